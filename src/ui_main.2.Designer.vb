@@ -1,0 +1,53 @@
+Partial Class ui_main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents launcher_top As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents panelcolorind As System.Windows.Forms.Panel
+    Friend WithEvents launcher_toplogo As System.Windows.Forms.PictureBox
+    Friend WithEvents gamemenu_home As System.Windows.Forms.Panel
+    Friend WithEvents tab_home As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents tab_updates As System.Windows.Forms.Label
+    Friend WithEvents tab_themes As System.Windows.Forms.Label
+    Friend WithEvents tab_graphics As System.Windows.Forms.Label
+    Friend WithEvents tab_switches As System.Windows.Forms.Label
+    Friend WithEvents tab_scores As System.Windows.Forms.Label
+    Friend WithEvents tab_leagues As System.Windows.Forms.Label
+    Friend WithEvents sbtn_config As System.Windows.Forms.Label
+    Friend WithEvents sbtn_settings As System.Windows.Forms.Label
+    Friend WithEvents mbtn_playpes As System.Windows.Forms.Label
+    Friend WithEvents tablist As System.Windows.Forms.ListBox
+    Friend WithEvents gamemenu_leagues As System.Windows.Forms.Panel
+    Friend WithEvents leaguelabel_information As System.Windows.Forms.Label
+    Friend WithEvents leaguepicture_selectedleague As System.Windows.Forms.PictureBox
+    Friend WithEvents leaguelabel_selectedleague As System.Windows.Forms.Label
+    Friend WithEvents leaguediv_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents leaguediv_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents leaguediv_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents mbtn_leagueapply As System.Windows.Forms.Label
+    Friend WithEvents leaguediv_9 As System.Windows.Forms.PictureBox
+    Friend WithEvents leaguediv_8 As System.Windows.Forms.PictureBox
+    Friend WithEvents leaguediv_7 As System.Windows.Forms.PictureBox
+    Friend WithEvents leaguediv_6 As System.Windows.Forms.PictureBox
+    Friend WithEvents leaguediv_5 As System.Windows.Forms.PictureBox
+    Friend WithEvents leaguediv_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents leaguepicture_teamlist As System.Windows.Forms.PictureBox
+    Friend WithEvents leaguelistbox_leagues As System.Windows.Forms.ListBox
+    Friend WithEvents gamemenu_switches As System.Windows.Forms.Panel
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents btngamever_103 As System.Windows.Forms.Label
+    Friend WithEvents btngamever_100 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents btnleague_brazilian As System.Windows.Forms.Label
+    Friend WithEvents btnleague_indonesian As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents btnmode_mlbal As System.Windows.Forms.Label
+    Friend WithEvents btnmode_default As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents mbtn_switchapply As System.Windows.Forms.Label
+    Friend WithEvents league_selected As System.Windows.Forms.ListBox
+    Friend WithEvents gamemode_selected As System.Windows.Forms.ListBox
+    Friend WithEvents gamever_selected As System.Windows.Forms.ListBox
+    Friend WithEvents gamemenu_scores As System.Windows.Forms.Panel
+End Class
