@@ -46,7 +46,7 @@ Public Class ui_akm
         End If
     End Sub
 
-    Private Sub gmb1s_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub gmb1s_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseUp
         drag = False
     End Sub
 
@@ -109,15 +109,6 @@ Public Class ui_akm
         ListBox1.Items.AddRange(teamname.Lines)
         ListBox1.SelectedIndex = 0
     End Sub
-
-    Public Function SafeImageFromFile(ByVal path As String) As Image
-        ' Reads through a read-only FileStream instead of Image.FromFile, which keeps the file
-        ' locked while the image is alive.
-        Using fs As New FileStream(path, FileMode.Open, FileAccess.Read)
-            Dim img As Image = Image.FromStream(fs)
-            Return img
-        End Using
-    End Function
 
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
         ' teampath and teamname are filled line for line, so the list index also picks the team's

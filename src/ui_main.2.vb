@@ -206,7 +206,7 @@ Partial Public Class ui_main
         Try
             ' Every scoreboard folder except img is listed. The first one is selected only when
             ' the list has entries.
-            Dim sub_scbnames() As String = Directory.GetDirectories("ZENMEFEN\zenmefen-scoreboards\")
+            Dim sub_scbnames() As String = Directory.GetDirectories("PES-ID\pesid-scoreboards\")
             Dim sub_scbnamecounter As Integer = 0
             While sub_scbnamecounter < sub_scbnames.Length
                 Dim sub_currentdirname As String = sub_scbnames(sub_scbnamecounter)

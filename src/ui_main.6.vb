@@ -143,4 +143,25 @@ Partial Public Class ui_main
     Private Sub launcher_top_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles launcher_top.Paint
 
     End Sub
+
+    ''' <summary>
+    ''' The borderless window is moved by dragging the top bar or its logo, as the other windows
+    ''' are moved by their form and Label1.
+    ''' </summary>
+    Private Sub launcher_top_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles launcher_top.MouseDown, launcher_toplogo.MouseDown
+        drag = True
+        mousex = Windows.Forms.Cursor.Position.X - Me.Left
+        mousey = Windows.Forms.Cursor.Position.Y - Me.Top
+    End Sub
+
+    Private Sub launcher_top_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles launcher_top.MouseMove, launcher_toplogo.MouseMove
+        If drag Then
+            Me.Top = Windows.Forms.Cursor.Position.Y - mousey
+            Me.Left = Windows.Forms.Cursor.Position.X - mousex
+        End If
+    End Sub
+
+    Private Sub launcher_top_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles launcher_top.MouseUp, launcher_toplogo.MouseUp
+        drag = False
+    End Sub
 End Class
