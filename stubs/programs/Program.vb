@@ -8,6 +8,9 @@
 '                 ZENMEFEN\config.exe and update.exe: only record that they were started.
 ' Every start, zlibtool's aside, appends its name and arguments to started.log in the working
 ' folder.
+' Mono starts a program by splitting its command line as a shell does, which drops the backslashes
+' of an unquoted argument: zlibtool gets PES-IDpesid-mlimg... for PES-ID\pesid-ml\img\..., and
+' finds the file under the working folder whose path, without its separators, is that argument.
 Imports ICSharpCode.SharpZipLib.Zip.Compression.Streams
 
 Module Program
@@ -15,12 +18,14 @@ Module Program
     Function Main(args As String()) As Integer
         Dim name As String = Path.GetFileName(Reflection.Assembly.GetEntryAssembly().Location).ToLowerInvariant()
         If name = "zlibtool.exe" Then
+            Dim target As String = Locate(".", args(0))
+            If target Is Nothing Then Throw New FileNotFoundException("No file for " & args(0))
             If args.Length > 1 AndAlso args(1) = "-d" Then
-                Using input As New InflaterInputStream(File.OpenRead(args(0))), output As FileStream = File.Create(args(0) & ".unzlib")
+                Using input As New InflaterInputStream(File.OpenRead(target)), output As FileStream = File.Create(target & ".unzlib")
                     input.CopyTo(output)
                 End Using
             Else
-                Using input As FileStream = File.OpenRead(args(0)), output As New DeflaterOutputStream(File.Create(args(0) & ".zlib"))
+                Using input As FileStream = File.OpenRead(target), output As New DeflaterOutputStream(File.Create(target & ".zlib"))
                     input.CopyTo(output)
                 End Using
             End If
@@ -28,6 +33,21 @@ Module Program
         End If
         File.AppendAllText("started.log", name & " " & String.Join(" ", args) & Environment.NewLine)
         Return 0
+    End Function
+
+    ''' <summary>
+    ''' The path under folder of the file named by rest, whose separators may have been dropped.
+    ''' </summary>
+    Function Locate(folder As String, rest As String) As String
+        If File.Exists(Path.Combine(folder, rest)) Then Return Path.Combine(folder, rest)
+        For Each child As String In Directory.GetDirectories(folder)
+            Dim childName As String = Path.GetFileName(child)
+            If rest.StartsWith(childName, StringComparison.Ordinal) Then
+                Dim found As String = Locate(child, rest.Substring(childName.Length).TrimStart("/"c, "\"c))
+                If found IsNot Nothing Then Return found
+            End If
+        Next
+        Return Nothing
     End Function
 
 End Module

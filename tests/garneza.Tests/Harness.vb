@@ -64,7 +64,12 @@ Public Module Harness
     Public Function Launch() As Global.garneza.ui_main
         Dim main As Global.garneza.ui_main = Forms.ui_main
         main.Show()
-        Application.DoEvents()
+        ' Half a second for the window manager to place the new window.
+        Dim settled As Date = Date.Now.AddMilliseconds(500)
+        While Date.Now < settled
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
         Return main
     End Function
 
