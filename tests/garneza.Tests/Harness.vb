@@ -55,6 +55,7 @@ Public Module Harness
         worker.SetApartmentState(ApartmentState.STA)
         worker.Start()
         worker.Join()
+        Process.Start("rm", "-rf """ & game & """").WaitForExit()
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
