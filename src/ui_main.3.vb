@@ -199,7 +199,7 @@ Partial Public Class ui_main
 #End Region
 #Region "LEAGUES OPTION TAB INTERACTOR"
     ''' <summary>
-    ''' Picture n maps to list item n-1, so leaguelistbox_leagues must hold at least eight names in
+    ''' Picture n maps to list item n-1, so leaguelistbox_leagues must hold at least nine names in
     ''' the same order as the pictures. The chosen name is later used as the folder under
     ''' PESIDLAUNCHER\2ndleague and is written into the save.
     ''' </summary>
@@ -234,6 +234,10 @@ Partial Public Class ui_main
     Private Sub leaguediv_8_Click(sender As Object, e As EventArgs) Handles leaguediv_8.Click
         leaguelabel_selectedleague.Text = leaguelistbox_leagues.Items(7)
         leaguepicture_selectedleague.Image = leaguediv_8.Image
+    End Sub
+    Private Sub leaguediv_9_Click(sender As Object, e As EventArgs) Handles leaguediv_9.Click
+        leaguelabel_selectedleague.Text = leaguelistbox_leagues.Items(8)
+        leaguepicture_selectedleague.Image = leaguediv_9.Image
     End Sub
     Private Sub mbtn_leagueapply_MouseEnter(sender As Object, e As EventArgs) Handles mbtn_leagueapply.MouseEnter
         mbtn_leagueapply.BackColor = mainbackcolor2

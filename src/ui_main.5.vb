@@ -17,6 +17,7 @@ Partial Public Class ui_main
             gamemenu_scores.BackgroundImage = My.Resources.gmenu_scores
             gamemenu_switches.BackgroundImage = My.Resources.gmenu_switches
             gamemenu_themes.BackgroundImage = My.Resources.gmenu_themes
+            gamemenu_updates.BackgroundImage = My.Resources.gmenu_updates
             Dim DefaultFontColor As Color = Nothing
             DefaultFontColor = Color.FromArgb(255, 255, 255)
             gamemenu_home.ForeColor = DefaultFontColor

@@ -169,6 +169,9 @@ Public Class GameFolderTests
                 Assert.Equal({"Theme applied to Default!"}, Messages(Sub() Click(main.mbtn_themeapply)))
                 Assert.Equal(Color.FromArgb(2, 183, 213).ToArgb(), main.tab_themes.BackColor.ToArgb())
                 Assert.Equal(Color.FromArgb(50, 50, 50).ToArgb(), main.tab_home.BackColor.ToArgb())
+                ' The built-in menu pictures (16 by 16 placeholders) replace the theme's (32 by 32).
+                Assert.Equal(New Size(16, 16), main.gamemenu_home.BackgroundImage.Size)
+                Assert.Equal(New Size(16, 16), main.gamemenu_updates.BackgroundImage.Size)
                 Assert.Equal({"Default"}, File.ReadAllLines("PESIDLAUNCHER/theme.ini"))
             End Sub)
     End Sub
