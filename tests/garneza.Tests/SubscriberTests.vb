@@ -25,6 +25,7 @@ Public Class SubscriberTests
             Sub()
                 Dim main As ui_main = Launch()
                 Click(main.mbtn_login)
+                Raise(main.TextBox1, "KeyDown", New KeyEventArgs(Keys.Enter))
                 Assert.False(main.Label17.Visible)
                 Assert.False(File.Exists("data.dat"))
 
