@@ -23,12 +23,6 @@ Public Module Harness
         End Get
     End Property
 
-    Public ReadOnly Property Save As String
-        Get
-            Return My.Computer.FileSystem.SpecialDirectories.MyDocuments & "/KONAMI/Pro Evolution Soccer 2013/psid/EDIT.bin"
-        End Get
-    End Property
-
     ''' <summary>
     ''' Lays out a fresh game folder (prepare may change it before the launcher starts), makes it
     ''' the working folder and runs body on an STA thread.
