@@ -70,7 +70,7 @@ Public Class ui_freetheme
 
         ' The archive can only be deleted here because ExtractThemeArchive closes it in its
         ' Finally block.
-        File.Delete("PESIDLAUNCHER\themes.dat")
+        My.Computer.FileSystem.DeleteFile("PESIDLAUNCHER\themes.dat")
 
         ' "Default" is always listed first, and the loop below skips a folder with that name so it
         ' appears only once. Only subfolders become theme choices.
@@ -96,7 +96,7 @@ Public Class ui_freetheme
     ''' C:\app\x.txt and is skipped.
     ''' </summary>
     Private Shared Sub ExtractThemeArchive(ByVal archivePath As String, ByVal targetFolder As String)
-        Dim baseFull As String = Path.GetFullPath(targetFolder)
+        Dim baseFull As String = Path.GetFullPath(Path.Combine(Directory.GetCurrentDirectory(), targetFolder))
         ' The trailing separator stops the StartsWith check from accepting a sibling folder such
         ' as "themes2".
         If Not baseFull.EndsWith(Path.DirectorySeparatorChar.ToString()) Then

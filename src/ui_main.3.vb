@@ -382,26 +382,25 @@ Partial Public Class ui_main
         ElseIf league_selected.SelectedIndex = 1 Then
             ' Choosing index 1 removes the files that index 0 copies into pesid-id.
             writer_league.WriteHex("DD04E007F20FD20FDF048B0712018C07E004E104E207E204E404F30F8900A109E604E704") '_LEAGUE_1ST_BRA_INSERT
-            ' The Exists checks also keep a missing dt04.img or dt06.img folder from failing the
-            ' delete, because File.Delete throws DirectoryNotFoundException when the folder is
-            ' absent.
-            If System.IO.File.Exists("PES-ID\pesid-id\img\dt04.img\unnamed_52.bin") Then
-                System.IO.File.Delete("PES-ID\pesid-id\img\dt04.img\unnamed_52.bin")
+            ' The Exists checks also keep a missing file, or a missing dt04.img or dt06.img
+            ' folder, from failing the delete, because DeleteFile throws when either is absent.
+            If My.Computer.FileSystem.GetFileInfo("PES-ID\pesid-id\img\dt04.img\unnamed_52.bin").Exists Then
+                My.Computer.FileSystem.DeleteFile("PES-ID\pesid-id\img\dt04.img\unnamed_52.bin")
             End If
-            If System.IO.File.Exists("PES-ID\pesid-id\img\dt04.img\unnamed_62.bin") Then
-                System.IO.File.Delete("PES-ID\pesid-id\img\dt04.img\unnamed_62.bin")
+            If My.Computer.FileSystem.GetFileInfo("PES-ID\pesid-id\img\dt04.img\unnamed_62.bin").Exists Then
+                My.Computer.FileSystem.DeleteFile("PES-ID\pesid-id\img\dt04.img\unnamed_62.bin")
             End If
-            If System.IO.File.Exists("PES-ID\pesid-id\img\dt06.img\unnamed_802.bin") Then
-                System.IO.File.Delete("PES-ID\pesid-id\img\dt06.img\unnamed_802.bin")
+            If My.Computer.FileSystem.GetFileInfo("PES-ID\pesid-id\img\dt06.img\unnamed_802.bin").Exists Then
+                My.Computer.FileSystem.DeleteFile("PES-ID\pesid-id\img\dt06.img\unnamed_802.bin")
             End If
-            If System.IO.File.Exists("PES-ID\pesid-id\img\dt06.img\unnamed_1022.bin") Then
-                System.IO.File.Delete("PES-ID\pesid-id\img\dt06.img\unnamed_1022.bin")
+            If My.Computer.FileSystem.GetFileInfo("PES-ID\pesid-id\img\dt06.img\unnamed_1022.bin").Exists Then
+                My.Computer.FileSystem.DeleteFile("PES-ID\pesid-id\img\dt06.img\unnamed_1022.bin")
             End If
-            If System.IO.File.Exists("PES-ID\pesid-id\img\dt06.img\unnamed_1040.bin") Then
-                System.IO.File.Delete("PES-ID\pesid-id\img\dt06.img\unnamed_1040.bin")
+            If My.Computer.FileSystem.GetFileInfo("PES-ID\pesid-id\img\dt06.img\unnamed_1040.bin").Exists Then
+                My.Computer.FileSystem.DeleteFile("PES-ID\pesid-id\img\dt06.img\unnamed_1040.bin")
             End If
-            If System.IO.File.Exists("PES-ID\pesid-id\img\dt06.img\unnamed_1359.bin") Then
-                System.IO.File.Delete("PES-ID\pesid-id\img\dt06.img\unnamed_1359.bin")
+            If My.Computer.FileSystem.GetFileInfo("PES-ID\pesid-id\img\dt06.img\unnamed_1359.bin").Exists Then
+                My.Computer.FileSystem.DeleteFile("PES-ID\pesid-id\img\dt06.img\unnamed_1359.bin")
             End If
         End If
         ' Closing here puts the patched bytes on disk before zlibtool reads the file to repack it.
@@ -418,14 +417,14 @@ Partial Public Class ui_main
         Try
             ' The old packed file must be gone before the rename, because RenameFile throws when
             ' the target name already exists.
-            File.Delete("PES-ID\pesid-ml\img\dt0f.img\unnamed_1982.bin")
+            My.Computer.FileSystem.DeleteFile("PES-ID\pesid-ml\img\dt0f.img\unnamed_1982.bin")
         Catch ex As Exception
         End Try
         ' RenameFile takes a bare file name as its second argument, so the result stays in
         ' dt0f.img.
         My.Computer.FileSystem.RenameFile("PES-ID\pesid-ml\img\dt0f.img\unnamed_1982.bin.unzlib.zlib", "unnamed_1982.bin")
         Try
-            File.Delete("PES-ID\pesid-ml\img\dt0f.img\unnamed_1982.bin.unzlib")
+            My.Computer.FileSystem.DeleteFile("PES-ID\pesid-ml\img\dt0f.img\unnamed_1982.bin.unzlib")
         Catch ex As Exception
         End Try
         Dim path As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\KONAMI\Pro Evolution Soccer 2013\psid\EDIT.bin"

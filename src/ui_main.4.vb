@@ -65,12 +65,12 @@ Partial Public Class ui_main
             bin_structures.WriteHex("DD04E007F20FD20FDF048B0712018C07E004E104E207E204E404F30F8900A109E604E704")
             ' These are the same six files that index 0 copies, so switching to league 1 leaves
             ' none of them in pesid-id.
-            If System.IO.File.Exists("PES-ID\pesid-id\img\dt04.img\unnamed_52.bin") Then System.IO.File.Delete("PES-ID\pesid-id\img\dt04.img\unnamed_52.bin")
-            If System.IO.File.Exists("PES-ID\pesid-id\img\dt04.img\unnamed_62.bin") Then System.IO.File.Delete("PES-ID\pesid-id\img\dt04.img\unnamed_62.bin")
-            If System.IO.File.Exists("PES-ID\pesid-id\img\dt06.img\unnamed_802.bin") Then System.IO.File.Delete("PES-ID\pesid-id\img\dt06.img\unnamed_802.bin")
-            If System.IO.File.Exists("PES-ID\pesid-id\img\dt06.img\unnamed_1022.bin") Then System.IO.File.Delete("PES-ID\pesid-id\img\dt06.img\unnamed_1022.bin")
-            If System.IO.File.Exists("PES-ID\pesid-id\img\dt06.img\unnamed_1040.bin") Then System.IO.File.Delete("PES-ID\pesid-id\img\dt06.img\unnamed_1040.bin")
-            If System.IO.File.Exists("PES-ID\pesid-id\img\dt06.img\unnamed_1359.bin") Then System.IO.File.Delete("PES-ID\pesid-id\img\dt06.img\unnamed_1359.bin")
+            If My.Computer.FileSystem.GetFileInfo("PES-ID\pesid-id\img\dt04.img\unnamed_52.bin").Exists Then My.Computer.FileSystem.DeleteFile("PES-ID\pesid-id\img\dt04.img\unnamed_52.bin")
+            If My.Computer.FileSystem.GetFileInfo("PES-ID\pesid-id\img\dt04.img\unnamed_62.bin").Exists Then My.Computer.FileSystem.DeleteFile("PES-ID\pesid-id\img\dt04.img\unnamed_62.bin")
+            If My.Computer.FileSystem.GetFileInfo("PES-ID\pesid-id\img\dt06.img\unnamed_802.bin").Exists Then My.Computer.FileSystem.DeleteFile("PES-ID\pesid-id\img\dt06.img\unnamed_802.bin")
+            If My.Computer.FileSystem.GetFileInfo("PES-ID\pesid-id\img\dt06.img\unnamed_1022.bin").Exists Then My.Computer.FileSystem.DeleteFile("PES-ID\pesid-id\img\dt06.img\unnamed_1022.bin")
+            If My.Computer.FileSystem.GetFileInfo("PES-ID\pesid-id\img\dt06.img\unnamed_1040.bin").Exists Then My.Computer.FileSystem.DeleteFile("PES-ID\pesid-id\img\dt06.img\unnamed_1040.bin")
+            If My.Computer.FileSystem.GetFileInfo("PES-ID\pesid-id\img\dt06.img\unnamed_1359.bin").Exists Then My.Computer.FileSystem.DeleteFile("PES-ID\pesid-id\img\dt06.img\unnamed_1359.bin")
         End If
         bin_structures.Close(True, False)
 
@@ -86,14 +86,14 @@ Partial Public Class ui_main
         ' The original must be gone before the rename, because RenameFile throws when the target
         ' name already exists.
         Try
-            System.IO.File.Delete("PES-ID\pesid-ml\img\dt0f.img\unnamed_1982.bin")
+            My.Computer.FileSystem.DeleteFile("PES-ID\pesid-ml\img\dt0f.img\unnamed_1982.bin")
         Catch ex As Exception
         End Try
         ' RenameFile takes only the new name, not a path. It is not inside a Try, so if no .zlib
         ' file was produced this throws and none of the save-data steps below run.
         My.Computer.FileSystem.RenameFile("PES-ID\pesid-ml\img\dt0f.img\unnamed_1982.bin.unzlib.zlib", "unnamed_1982.bin")
         Try
-            System.IO.File.Delete("PES-ID\pesid-ml\img\dt0f.img\unnamed_1982.bin.unzlib")
+            My.Computer.FileSystem.DeleteFile("PES-ID\pesid-ml\img\dt0f.img\unnamed_1982.bin.unzlib")
         Catch ex As Exception
         End Try
 

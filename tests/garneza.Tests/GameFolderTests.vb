@@ -13,6 +13,44 @@ Public Class GameFolderTests
         File.WriteAllText(game & "/PESIDLAUNCHER/theme.ini", "Crimson")
     End Sub
 
+    ''' <summary>
+    ''' A blank game save, so the names an apply writes into it are its own.
+    ''' </summary>
+    Private Shared Sub BlankSave(game As String)
+        File.WriteAllBytes(Save, New Byte(5399999) {})
+    End Sub
+
+    Private Shared ReadOnly Property Save As String
+        Get
+            Return My.Computer.FileSystem.SpecialDirectories.MyDocuments & "/KONAMI/Pro Evolution Soccer 2013/psid/EDIT.bin"
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The 32-byte name slots of the save at offsets, without their trailing zeros.
+    ''' </summary>
+    Private Shared Function SavedNames(ParamArray offsets As Integer()) As String()
+        Dim data As Byte() = File.ReadAllBytes(Save)
+        Return offsets.Select(Function(at) Text.Encoding.ASCII.GetString(data, at, 32).TrimEnd(Chr(0))).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' zlib data inflated, and with block written over it at 0x320 when one is given.
+    ''' </summary>
+    Private Shared Function Inflated(file As String, Optional block As String = Nothing) As Byte()
+        Using input As New ICSharpCode.SharpZipLib.Zip.Compression.Streams.InflaterInputStream(IO.File.OpenRead(file)), output As New MemoryStream()
+            input.CopyTo(output)
+            Dim data As Byte() = output.ToArray()
+            For i As Integer = 0 To If(block, "").Length \ 2 - 1
+                data(&H320 + i) = Convert.ToByte(block.Substring(i * 2, 2), 16)
+            Next
+            Return data
+        End Using
+    End Function
+
+    Private Const IndonesianBlock As String = "EA07E907EB07ED07D507EF07A50FF107D307F007DE07EE07EC07D907D707DA07D007D107"
+    Private Const BrazilianBlock As String = "DD04E007F20FD20FDF048B0712018C07E004E104E207E204E404F30F8900A109E604E704"
+
     <Fact>
     Public Sub Play_CopiesTheVersionsPidAndStartsItsGame()
         InGame(
@@ -40,8 +78,6 @@ Public Class GameFolderTests
             End Sub)
     End Sub
 
-    ' APPLY on the LEAGUES and SWITCHES tabs is not run here: under Mono 6.8 File.Delete ignores
-    ' MONO_IOMAP, so the old unnamed_1982.bin stays and the rename after it fails (README).
     <Fact>
     Public Sub Leagues_PickingALogoShowsThatLeague()
         InGame(
@@ -73,6 +109,57 @@ Public Class GameFolderTests
                 Assert.Equal(0, main.league_selected.SelectedIndex)
                 Assert.Equal({chosen, main.btnmode_default.BackColor}, {main.btnleague_indonesian.BackColor, main.btnleague_brazilian.BackColor})
             End Sub, AddressOf UseCrimson)
+    End Sub
+
+    <Fact>
+    Public Sub Leagues_ApplyCopiesTheLeaguePatchesItsStructuresAndNamesTheSave()
+        InGame(
+            Sub()
+                Dim main As ui_main = Launch()
+                Click(main.tab_switches)
+                Click(main.btngamever_100)
+                Click(main.btnmode_default)
+                Click(main.btnleague_indonesian)
+                Click(main.tab_leagues)
+                Click(main.leaguediv_3)
+                Dim league As String = main.leaguelabel_selectedleague.Text
+                Dim source As String = "PESIDLAUNCHER/2ndleague/" & league & "/"
+                Assert.Equal({"Applied!"}, Messages(Sub() Click(main.mbtn_leagueapply)))
+                Assert.Equal(File.ReadAllBytes(source & "logo.bin"), File.ReadAllBytes("PES-ID/pesid-ml/img/dt04.img/unnamed_71.bin"))
+                Assert.Equal(File.ReadAllBytes(source & "flag-4.bin"), File.ReadAllBytes("PES-ID/pesid-ml/img/dt06.img/unnamed_1359.bin"))
+                Assert.Equal(Inflated(source & "structures.bin", IndonesianBlock), Inflated("PES-ID/pesid-ml/img/dt0f.img/unnamed_1982.bin"))
+                Assert.Equal({"unnamed_1982.bin"}, Directory.GetFiles("PES-ID/pesid-ml/img/dt0f.img").Select(Function(f) Path.GetFileName(f)))
+                Assert.Equal({"Liga 1", "Liga 1", "Piala Presiden", "Piala Presiden", league, league, league, league},
+                             SavedNames(&H51647A, &H5164C6, &H51653E, &H51658A, &H516C22, &H516C6E, &H516602, &H51664E))
+                Assert.Equal({league, "0", "0", "0"}, File.ReadAllLines("PESIDLAUNCHER/config.ini"))
+            End Sub, AddressOf BlankSave)
+    End Sub
+
+    <Fact>
+    Public Sub Switches_ApplyCopiesTheIndonesianLeagueAndTheBrazilianOneRemovesIt()
+        InGame(
+            Sub()
+                Dim main As ui_main = Launch()
+                Click(main.tab_switches)
+                Click(main.btngamever_103)
+                Click(main.btnmode_mlbal)
+                Click(main.btnleague_indonesian)
+                Assert.Equal({"Applied!"}, Messages(Sub() Click(main.mbtn_switchapply)))
+                Dim sources As String() = {"logo.bin", "logo_cup.bin", "flag-1.bin", "flag-2.bin", "flag-3.bin", "flag-4.bin"}
+                Dim copies As String() = {"dt04.img/unnamed_52.bin", "dt04.img/unnamed_62.bin", "dt06.img/unnamed_802.bin", "dt06.img/unnamed_1022.bin", "dt06.img/unnamed_1040.bin", "dt06.img/unnamed_1359.bin"}
+                For i As Integer = 0 To 5
+                    Assert.Equal(File.ReadAllBytes("PESIDLAUNCHER/indonesianleague/" & sources(i)), File.ReadAllBytes("PES-ID/pesid-id/img/" & copies(i)))
+                Next
+
+                Click(main.btnleague_brazilian)
+                Assert.Equal({"Applied!"}, Messages(Sub() Click(main.mbtn_switchapply)))
+                Assert.DoesNotContain(copies, Function(f) File.Exists("PES-ID/pesid-id/img/" & f))
+                Dim league As String = main.leaguelabel_selectedleague.Text
+                Assert.Equal(Inflated("PESIDLAUNCHER/2ndleague/" & league & "/structures-ml.bin", BrazilianBlock), Inflated("PES-ID/pesid-ml/img/dt0f.img/unnamed_1982.bin"))
+                Assert.Equal({"Brasileiro Serie A", "Brasileiro Serie A", "Copa do Brasil", "Copa do Brasil", league},
+                             SavedNames(&H51647A, &H5164C6, &H51653E, &H51658A, &H516C22))
+                Assert.Equal({league, "1", "1", "1"}, File.ReadAllLines("PESIDLAUNCHER/config.ini"))
+            End Sub, AddressOf BlankSave)
     End Sub
 
     <Fact>

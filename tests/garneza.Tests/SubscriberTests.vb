@@ -73,8 +73,6 @@ Public Class SubscriberTests
         End Try
     End Sub
 
-    ' DOWNLOAD in this window is not run here: under Mono 6.8 its extraction skips every entry
-    ' (README).
     <Fact>
     Public Sub FreeThemes_ListsTheServedThemesWithTheirAddresses()
         InGame(
@@ -86,6 +84,28 @@ Public Class SubscriberTests
                 Assert.Equal("https://downloads.example/Ocean.zip?dl=1", free.originallink.Text)
                 free.ListBox1.SelectedIndex = 1
                 Assert.Equal("https://downloads.example/Forest.zip?dl=1", free.originallink.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FreeThemes_DownloadAddsTheThemeThatThemesThenApplies()
+        InGame(
+            Sub()
+                Dim main As ui_main = Launch()
+                Click(main.mbtn_dtwa)
+                Dim free As ui_freetheme = OpenForm(Of ui_freetheme)()
+                free.ListBox1.SelectedIndex = 1
+                Assert.Equal({"Forest Successfully downloaded, you can change your theme to Forest in the main launcher."}, Messages(Sub() Click(free.tab_home)))
+                Assert.True(File.Exists("PESIDLAUNCHER/themes/Forest/config.ini"))
+                Assert.False(File.Exists("PESIDLAUNCHER/themes.dat"))
+                Dim themes As List(Of String) = main.themescb_selected.Items.Cast(Of String)().ToList()
+                Assert.Equal({"Default", "Crimson", "Forest"}, themes.Take(1).Concat(themes.Skip(1).OrderBy(Function(t) t)))
+
+                free.Close()
+                Click(main.tab_themes)
+                main.themescb_selected.Text = "Forest"
+                Assert.Equal({"Theme applied to Forest!"}, Messages(Sub() Click(main.mbtn_themeapply)))
+                Assert.Equal(Color.FromArgb(30, 140, 60).ToArgb(), main.tab_themes.BackColor.ToArgb())
             End Sub)
     End Sub
 
