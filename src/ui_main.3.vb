@@ -325,8 +325,8 @@ Partial Public Class ui_main
     ''' be reordered.
     ''' </summary>
     Private Sub mbtn_switchapply_Click(sender As Object, e As EventArgs) Handles mbtn_switchapply.Click
-        ' A failed copy skips the rest of this block without any message. The repacking below
-        ' still runs on whatever unnamed_1982.bin is already in place.
+        ' A failed copy skips the rest of this block, says why and stops the apply before
+        ' anything is repacked or written into the save.
         Try
             ' Only mode 1 uses structures-ml.bin. With an index other than 0 or 1, no structure
             ' file is copied at all.
@@ -342,6 +342,8 @@ Partial Public Class ui_main
             File.Copy("PESIDLAUNCHER\2ndleague\" & leaguelabel_selectedleague.Text & "\flag-3.bin", "PES-ID\pesid-ml\img\dt06.img\unnamed_1040.bin", True)
             File.Copy("PESIDLAUNCHER\2ndleague\" & leaguelabel_selectedleague.Text & "\flag-4.bin", "PES-ID\pesid-ml\img\dt06.img\unnamed_1359.bin", True)
         Catch ex As Exception
+            MsgBox("Failed to apply: " & ex.Message, MsgBoxStyle.Exclamation, "PES-ID UI")
+            Exit Sub
         End Try
         Dim psi_z As New ProcessStartInfo()
         psi_z.FileName = "PESIDLAUNCHER\zlibtool.exe"
@@ -507,9 +509,10 @@ Partial Public Class ui_main
         psi_enc.Arguments = "/encrypt:" & ControlChars.Quote & path & ControlChars.Quote
         psi_enc.UseShellExecute = True
         psi_enc.WindowStyle = ProcessWindowStyle.Minimized
-        ' This run is not waited on, so config.ini is written and the message is shown while
-        ' encryption may still be running.
+        ' Encryption must finish before the message is shown, so that the game or another apply
+        ' never meets a save that is still decrypted.
         proce2 = Process.Start(psi_enc)
+        proce2.WaitForExit()
         ' config.ini holds four lines in this order: the second-league name, the game version
         ' index, the mode index and the main league index. A list with nothing selected writes -1.
         ' The StreamWriter replaces the whole file each time.

@@ -5,7 +5,8 @@ Partial Public Class ui_main
     Inherits System.Windows.Forms.Form
 
     Private Sub mbtn_leagueapply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mbtn_leagueapply.Click
-        ' One failed copy skips the remaining copies in this block, and the error is dropped.
+        ' One failed copy skips the remaining copies in this block, says why and stops the apply
+        ' before anything is repacked or written into the save.
         Try
             If gamemode_selected.SelectedIndex = 1 Then
                 ' All paths are relative to the working directory, so the tool must run from the
@@ -23,10 +24,11 @@ Partial Public Class ui_main
             System.IO.File.Copy("PESIDLAUNCHER\2ndleague\" & leaguelabel_selectedleague.Text & "\flag-3.bin", "PES-ID\pesid-ml\img\dt06.img\unnamed_1040.bin", True)
             System.IO.File.Copy("PESIDLAUNCHER\2ndleague\" & leaguelabel_selectedleague.Text & "\flag-4.bin", "PES-ID\pesid-ml\img\dt06.img\unnamed_1359.bin", True)
         Catch ex As Exception
+            MsgBox("Failed to apply: " & ex.Message, vbExclamation, "PES-ID UI")
+            Exit Sub
         End Try
         ' zlibtool with -d writes the inflated copy beside the input as unnamed_1982.bin.unzlib,
-        ' which the Writer below opens. This step runs even when the copies above failed, so it
-        ' then inflates whatever unnamed_1982.bin already held.
+        ' which the Writer below opens.
         Dim unz_structures As ProcessStartInfo = New ProcessStartInfo()
         unz_structures.FileName = "PESIDLAUNCHER\zlibtool.exe"
         unz_structures.Arguments = "PES-ID\pesid-ml\img\dt0f.img\unnamed_1982.bin -d"
@@ -182,6 +184,7 @@ Partial Public Class ui_main
         encrypt.UseShellExecute = True
         encrypt.WindowStyle = ProcessWindowStyle.Minimized
         proce2 = Process.Start(encrypt)
+        proce2.WaitForExit()
 
         ' Four lines, in this order: league label, game version index, game mode index, league
         ' index. For example "Liga 1", 0, 1, 0 gives the lines Liga 1 / 0 / 1 / 0. Later writes

@@ -132,6 +132,13 @@ Public Class GameFolderTests
                 Assert.Equal({"Liga 1", "Liga 1", "Piala Presiden", "Piala Presiden", league, league, league, league},
                              SavedNames(&H51647A, &H5164C6, &H51653E, &H51658A, &H516C22, &H516C6E, &H516602, &H51664E))
                 Assert.Equal({league, "0", "0", "0"}, File.ReadAllLines("PESIDLAUNCHER/config.ini"))
+
+                ' A league that lacks one of its files says so and leaves the save and config.ini.
+                Click(main.leaguediv_2)
+                File.Delete("PESIDLAUNCHER/2ndleague/" & main.leaguelabel_selectedleague.Text & "/flag-4.bin")
+                Assert.StartsWith("Failed to apply: ", Assert.Single(Messages(Sub() Click(main.mbtn_leagueapply))))
+                Assert.Equal({league, league}, SavedNames(&H516C22, &H516602))
+                Assert.Equal({league, "0", "0", "0"}, File.ReadAllLines("PESIDLAUNCHER/config.ini"))
             End Sub, AddressOf BlankSave)
     End Sub
 
@@ -158,6 +165,14 @@ Public Class GameFolderTests
                 Assert.Equal(Inflated("PESIDLAUNCHER/2ndleague/" & league & "/structures-ml.bin", BrazilianBlock), Inflated("PES-ID/pesid-ml/img/dt0f.img/unnamed_1982.bin"))
                 Assert.Equal({"Brasileiro Serie A", "Brasileiro Serie A", "Copa do Brasil", "Copa do Brasil", league},
                              SavedNames(&H51647A, &H5164C6, &H51653E, &H51658A, &H516C22))
+                Assert.Equal({league, "1", "1", "1"}, File.ReadAllLines("PESIDLAUNCHER/config.ini"))
+
+                ' Without the league's files nothing is applied, and the message says why.
+                File.Delete("PESIDLAUNCHER/2ndleague/" & league & "/flag-4.bin")
+                Click(main.btnleague_indonesian)
+                Assert.StartsWith("Failed to apply: ", Assert.Single(Messages(Sub() Click(main.mbtn_switchapply))))
+                Assert.DoesNotContain(copies, Function(f) File.Exists("PES-ID/pesid-id/img/" & f))
+                Assert.Equal({"Brasileiro Serie A", league}, SavedNames(&H51647A, &H516C22))
                 Assert.Equal({league, "1", "1", "1"}, File.ReadAllLines("PESIDLAUNCHER/config.ini"))
             End Sub, AddressOf BlankSave)
     End Sub
