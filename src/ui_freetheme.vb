@@ -151,7 +151,9 @@ Public Class ui_freetheme
 
         Dim i As String = 0
         Do Until i = txt.Lines.Count
-            If i = 0 Then
+            ' A line without a hyphen, such as the empty one after a final newline, names no theme.
+            If txt.Lines(i).IndexOf("-"c) < 0 Then
+            ElseIf themename.Text = "" Then
                 themelink.Text = txt.Lines(i).Substring(txt.Lines(i).IndexOf("-"c) + 1)
                 themename.Text = txt.Lines(i).Substring(0, txt.Lines(i).IndexOf("-"))
             Else

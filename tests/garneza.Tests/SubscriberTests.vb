@@ -75,16 +75,31 @@ Public Class SubscriberTests
 
     <Fact>
     Public Sub FreeThemes_ListsTheServedThemesWithTheirAddresses()
-        InGame(
-            Sub()
-                Dim main As ui_main = Launch()
-                Click(main.mbtn_dtwa)
-                Dim free As ui_freetheme = OpenForm(Of ui_freetheme)()
-                Assert.Equal({"Ocean", "Forest"}, free.ListBox1.Items.Cast(Of String)())
-                Assert.Equal("https://downloads.example/Ocean.zip?dl=1", free.originallink.Text)
-                free.ListBox1.SelectedIndex = 1
-                Assert.Equal("https://downloads.example/Forest.zip?dl=1", free.originallink.Text)
-            End Sub)
+        Dim list As String = Served & "/ui-theme.txt"
+        Dim original As String = File.ReadAllText(list)
+        Try
+            InGame(
+                Sub()
+                    Dim main As ui_main = Launch()
+                    Click(main.mbtn_dtwa)
+                    Dim free As ui_freetheme = OpenForm(Of ui_freetheme)()
+                    Assert.Equal({"Ocean", "Forest"}, free.ListBox1.Items.Cast(Of String)())
+                    Assert.Equal("https://downloads.example/Ocean.zip?dl=1", free.originallink.Text)
+                    free.ListBox1.SelectedIndex = 1
+                    Assert.Equal("https://downloads.example/Forest.zip?dl=1", free.originallink.Text)
+
+                    ' A line without a hyphen, and the end of a list that ends with a newline, name
+                    ' no theme.
+                    free.Close()
+                    File.WriteAllText(list, "Free themes" & vbLf & original & vbLf)
+                    Click(main.mbtn_dtwa)
+                    free = OpenForm(Of ui_freetheme)()
+                    Assert.Equal({"Ocean", "Forest"}, free.ListBox1.Items.Cast(Of String)())
+                    Assert.Equal("https://downloads.example/Ocean.zip?dl=1", free.originallink.Text)
+                End Sub)
+        Finally
+            File.WriteAllText(list, original)
+        End Try
     End Sub
 
     <Fact>
