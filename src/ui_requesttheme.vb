@@ -84,8 +84,9 @@ Public Class ui_requesttheme
             ' Port 587 with EnableSsl makes SmtpClient upgrade the connection with STARTTLS.
             client.Port = 587
             client.EnableSsl = True
-
-            client.Credentials = New System.Net.NetworkCredential("themes@requests.example", "YOUR_SMTP_PASSWORD")
+            ' The mail account is read from garneza.exe.config (App.config), not built into the
+            ' program.
+            client.Credentials = New System.Net.NetworkCredential(System.Configuration.ConfigurationManager.AppSettings("SmtpUser"), System.Configuration.ConfigurationManager.AppSettings("SmtpPassword"))
             client.Send(newmessage)
             MsgBox("Theme Requested! If possible the theme will be added, please oftenly check available themes in [Download Themes Without Ads]", MsgBoxStyle.Information, "ZENMEFEN UI")
             ' The window closes only after a successful send; on failure it stays open with the
