@@ -5,9 +5,9 @@ Partial Public Class ui_main
 
     ''' <summary>
     ''' Suffix 1 is the resting colour and suffix 2 the hover colour. Main colours serve tab_home
-    ''' and the mbtn_ buttons, and second colours serve the other tabs and the sbtn_ buttons. They
-    ''' keep their default value when the theme is Default or fails before they are set, yet the
-    ''' hover handlers assign them regardless.
+    ''' and the mbtn_ buttons, and second colours serve the other tabs and the sbtn_ buttons. Load
+    ''' starts them at the Default theme's colours, the designer's, which stand when the theme is
+    ''' Default or fails before they are set.
     ''' </summary>
     Public Shared mainbackcolor1, mainbackcolor2, mainfontcolor1, mainfontcolor2, secondbackcolor1, secondbackcolor2, secondfontcolor1, secondfontcolor2 As Color
 
@@ -17,6 +17,14 @@ Partial Public Class ui_main
     ''' </summary>
     Private Sub ui_main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         fadingin.Start()
+        mainbackcolor1 = Color.FromArgb(2, 183, 213)
+        mainbackcolor2 = Color.FromArgb(0, 145, 169)
+        mainfontcolor1 = Color.FromArgb(116, 236, 255)
+        mainfontcolor2 = Color.FromArgb(116, 236, 255)
+        secondbackcolor1 = Color.FromArgb(50, 50, 50)
+        secondbackcolor2 = Color.FromArgb(30, 30, 30)
+        secondfontcolor1 = Color.FromArgb(128, 128, 128)
+        secondfontcolor2 = Color.FromArgb(128, 128, 128)
         Try
             ' Only the first line of theme.ini counts: it names a folder under
             ' PESIDLAUNCHER\themes. The name is put into the combo box before the list below fills
@@ -24,9 +32,9 @@ Partial Public Class ui_main
             Dim themestr As New StreamReader("PESIDLAUNCHER\theme.ini")
             Dim themetxtbox As New TextBox
             themetxtbox.Text = themestr.ReadToEnd
+            themestr.Close()
             themetxtbox.Text = themetxtbox.Lines(0)
             themescb_selected.Text = themetxtbox.Text
-            themestr.Close()
             ' Default skips all theme files and leaves the designer colours and images in place.
             If Not themetxtbox.Text = "Default" Then
                 Dim colorstr As New StreamReader("PESIDLAUNCHER\themes\" & themetxtbox.Text & "\config.ini")
@@ -129,8 +137,8 @@ Partial Public Class ui_main
                 leaguelistbox_leagues.Items.Add(sub_subdir.Name)
                 sub_leaguenamecounter = sub_leaguenamecounter + 1
             End While
-            ' Only counts from one to nine reveal slots, and always the first N. With zero
-            ' leagues, or ten and more, every slot is left as it was.
+            ' The first N slots are revealed, and all nine for nine leagues or more. With zero
+            ' leagues, every slot is left as it was.
             If leaguelistbox_leagues.Items.Count = 1 Then
                 leaguediv_1.Visible = True
             ElseIf leaguelistbox_leagues.Items.Count = 2 Then
@@ -175,7 +183,7 @@ Partial Public Class ui_main
                 leaguediv_6.Visible = True
                 leaguediv_7.Visible = True
                 leaguediv_8.Visible = True
-            ElseIf leaguelistbox_leagues.Items.Count = 9 Then
+            ElseIf leaguelistbox_leagues.Items.Count >= 9 Then
                 leaguediv_1.Visible = True
                 leaguediv_2.Visible = True
                 leaguediv_3.Visible = True
@@ -266,10 +274,10 @@ Partial Public Class ui_main
             Dim readgraphics As New StreamReader("PESIDLAUNCHER\graphics.ini")
             Dim rtxtgraphics As New RichTextBox
             rtxtgraphics.Text = readgraphics.ReadToEnd
+            readgraphics.Close()
             maingraphicsselected.SelectedIndex = CInt(rtxtgraphics.Lines(0))
             turfselected.SelectedIndex = CInt(rtxtgraphics.Lines(1))
             skiesselected.SelectedIndex = CInt(rtxtgraphics.Lines(2))
-            readgraphics.Close()
         Catch ex As Exception
 
         End Try
@@ -277,11 +285,11 @@ Partial Public Class ui_main
             Dim readconfig As New StreamReader("PESIDLAUNCHER\config.ini")
             Dim rtxt As New RichTextBox
             rtxt.Text = readconfig.ReadToEnd
+            readconfig.Close()
             leaguelabel_selectedleague.Text = rtxt.Lines(0)
             gamever_selected.SelectedIndex = CInt(rtxt.Lines(1))
             gamemode_selected.SelectedIndex = CInt(rtxt.Lines(2))
             league_selected.SelectedIndex = CInt(rtxt.Lines(3))
-            readconfig.Close()
         Catch ex As Exception
         End Try
         Try
@@ -296,8 +304,8 @@ Partial Public Class ui_main
                 Dim readotherconfig As New StreamReader(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\KONAMI\Pro Evolution Soccer 2013\plus2.dat")
                 Dim rtxtother As New RichTextBox
                 rtxtother.Text = readotherconfig.ReadToEnd
-                TextBox1.Text = rtxtother.Lines(0)
                 readotherconfig.Close()
+                TextBox1.Text = rtxtother.Lines(0)
             End If
         Catch ex As Exception
         End Try
@@ -323,8 +331,8 @@ Partial Public Class ui_main
     ''' <summary>
     ''' The chosen library is copied over pid.dll before the start, so pid.dll always matches the
     ''' build being launched. Index 0 pairs pid_100.dll with zenmefen2013_100.exe, and index 1 pairs
-    ''' pid_104.dll with zenmefen2013.exe. Any other index does nothing, and if the copy throws, the
-    ''' game is not started.
+    ''' pid_104.dll with zenmefen2013.exe. Any other index does nothing, and if the copy or the start
+    ''' throws, a message says why.
     ''' </summary>
     Private Sub Label10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mbtn_playpes.Click
         Try
@@ -338,6 +346,7 @@ Partial Public Class ui_main
                 sub_openPES = Process.Start("zenmefen2013.exe")
             End If
         Catch ex As Exception
+            MsgBox("Failed to start the game: " & ex.Message, MsgBoxStyle.Exclamation, "PES-ID UI")
         End Try
     End Sub
 

@@ -39,10 +39,17 @@ Public Class MainWindowTests
     Public Sub Load_WithoutSavedSettingsKeepsTheDefaults()
         InGame(
             Sub()
+                ' As in a program just started, no theme has set the shared colours yet.
+                ui_main.mainbackcolor1 = Color.Empty
+                ui_main.mainfontcolor1 = Color.Empty
                 Dim main As ui_main = Launch()
                 Assert.Equal("EFL Championship", main.leaguelabel_selectedleague.Text)
                 Assert.Equal({0, 0, 0, 0}, {main.gamever_selected.SelectedIndex, main.gamemode_selected.SelectedIndex, main.league_selected.SelectedIndex, main.autocheckselected.SelectedIndex})
                 Assert.Equal("", main.TextBox1.Text)
+                ' Leaving a button after hovering it gives back the Default theme's colours.
+                Raise(main.mbtn_playpes, "MouseEnter")
+                Raise(main.mbtn_playpes, "MouseLeave")
+                Assert.Equal({Color.FromArgb(2, 183, 213).ToArgb(), Color.FromArgb(116, 236, 255).ToArgb()}, {main.mbtn_playpes.BackColor.ToArgb(), main.mbtn_playpes.ForeColor.ToArgb()})
             End Sub)
     End Sub
 
