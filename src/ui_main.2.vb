@@ -17,6 +17,7 @@ Partial Public Class ui_main
     ''' </summary>
     Private Sub ui_main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         fadingin.Start()
+        ' The Default theme's colours stand until a theme's config.ini replaces them below.
         mainbackcolor1 = Color.FromArgb(2, 183, 213)
         mainbackcolor2 = Color.FromArgb(0, 145, 169)
         mainfontcolor1 = Color.FromArgb(116, 236, 255)
