@@ -50,4 +50,53 @@ Partial Class ui_main
     Friend WithEvents gamemode_selected As System.Windows.Forms.ListBox
     Friend WithEvents gamever_selected As System.Windows.Forms.ListBox
     Friend WithEvents gamemenu_scores As System.Windows.Forms.Panel
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents scoreslbl_selectedsb As System.Windows.Forms.Label
+    Friend WithEvents scorespb_selectedsb As System.Windows.Forms.PictureBox
+    Friend WithEvents mbtn_scorenext As System.Windows.Forms.Label
+    Friend WithEvents mbtn_scoreprevious As System.Windows.Forms.Label
+    Friend WithEvents scoreslb_sblist As System.Windows.Forms.ListBox
+    Friend WithEvents status169 As System.Windows.Forms.Label
+    Friend WithEvents status43 As System.Windows.Forms.Label
+    Friend WithEvents gamemenu_graphics As System.Windows.Forms.Panel
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents graphicsskies_hd As System.Windows.Forms.Label
+    Friend WithEvents graphicsskies_default As System.Windows.Forms.Label
+    Friend WithEvents graphicsturf_hd As System.Windows.Forms.Label
+    Friend WithEvents graphicsturf_default As System.Windows.Forms.Label
+    Friend WithEvents graphicsmain_zenmefen As System.Windows.Forms.Label
+    Friend WithEvents graphicsmain_default As System.Windows.Forms.Label
+    Friend WithEvents graphicslbl_apply As System.Windows.Forms.Label
+    Friend WithEvents skiesselected As System.Windows.Forms.ListBox
+    Friend WithEvents turfselected As System.Windows.Forms.ListBox
+    Friend WithEvents maingraphicsselected As System.Windows.Forms.ListBox
+    Friend WithEvents gamemenu_themes As System.Windows.Forms.Panel
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents themescb_selected As System.Windows.Forms.ComboBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents sbtn_downloadthemes As System.Windows.Forms.Label
+    Friend WithEvents mbtn_themeapply As System.Windows.Forms.Label
+    Friend WithEvents gamemenu_updates As System.Windows.Forms.Panel
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents autocheckselected As System.Windows.Forms.ListBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents panelradioautocheck As System.Windows.Forms.Panel
+    Friend WithEvents indicatorautocheck As System.Windows.Forms.PictureBox
+    Friend WithEvents labelautocheck As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Updatetextinfo As System.Windows.Forms.RichTextBox
+    Friend WithEvents mbtn_checkforupdates As System.Windows.Forms.Label
+    Friend WithEvents patchversion As System.Windows.Forms.TextBox
+    Friend WithEvents linktoupdate As System.Windows.Forms.TextBox
+    Friend WithEvents openingweb As System.Windows.Forms.Timer
+    Friend WithEvents windmin As System.Windows.Forms.PictureBox
+    Friend WithEvents windexit As System.Windows.Forms.PictureBox
+    Friend WithEvents mbtn_updatenow As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents mbtn_login As System.Windows.Forms.Label
 End Class
