@@ -315,14 +315,14 @@ Partial Public Class ui_main
     ''' <summary>
     ''' A failed start is silently ignored.
     ''' </summary>
-    Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sbtn_settings.Click
+    Private Sub sbtn_settings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sbtn_settings.Click
         Try
             Dim sub_openconfig As New Process
             sub_openconfig = Process.Start("settings.exe")
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub Label12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sbtn_config.Click
+    Private Sub sbtn_config_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sbtn_config.Click
         Try
             Dim sub_openconfig As New Process
             sub_openconfig = Process.Start("ZENMEFEN\config.exe")
@@ -335,7 +335,7 @@ Partial Public Class ui_main
     ''' pid_104.dll with zenmefen2013.exe. Any other index does nothing, and if the copy or the start
     ''' throws, a message says why.
     ''' </summary>
-    Private Sub Label10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mbtn_playpes.Click
+    Private Sub mbtn_playpes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mbtn_playpes.Click
         Try
             If gamever_selected.SelectedIndex = 0 Then
                 File.Copy("PESIDLAUNCHER\pid_100.dll", "pid.dll", True)

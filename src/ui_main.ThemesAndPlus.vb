@@ -360,7 +360,7 @@ Partial Public Class ui_main
         mbtn_updatenow.ForeColor = mainfontcolor1
     End Sub
 
-    Private Sub Label20_Click_1(sender As Object, e As EventArgs) Handles mbtn_dtwa.Click
+    Private Sub mbtn_dtwa_Click(sender As Object, e As EventArgs) Handles mbtn_dtwa.Click
         ui_freetheme.Show()
     End Sub
 
