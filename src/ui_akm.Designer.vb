@@ -31,7 +31,7 @@ Partial Class ui_akm
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
-        Me.mbtn_cancel = New System.Windows.Forms.Label()
+        Me.mbtn_apply = New System.Windows.Forms.Label()
         Me.windexit = New System.Windows.Forms.PictureBox()
         Me.ComboBox2 = New System.Windows.Forms.ComboBox()
         Me.teamname = New System.Windows.Forms.RichTextBox()
@@ -118,17 +118,17 @@ Partial Class ui_akm
         Me.ComboBox1.TabIndex = 6
         Me.ComboBox1.Text = "pa"
         '
-        'mbtn_cancel
+        'mbtn_apply
         '
-        Me.mbtn_cancel.BackColor = System.Drawing.Color.FromArgb(CType(CType(2, Byte), Integer), CType(CType(183, Byte), Integer), CType(CType(213, Byte), Integer))
-        Me.mbtn_cancel.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.mbtn_cancel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(116, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.mbtn_cancel.Location = New System.Drawing.Point(996, 605)
-        Me.mbtn_cancel.Name = "mbtn_cancel"
-        Me.mbtn_cancel.Size = New System.Drawing.Size(130, 40)
-        Me.mbtn_cancel.TabIndex = 7
-        Me.mbtn_cancel.Text = "APPLY"
-        Me.mbtn_cancel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.mbtn_apply.BackColor = System.Drawing.Color.FromArgb(CType(CType(2, Byte), Integer), CType(CType(183, Byte), Integer), CType(CType(213, Byte), Integer))
+        Me.mbtn_apply.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mbtn_apply.ForeColor = System.Drawing.Color.FromArgb(CType(CType(116, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.mbtn_apply.Location = New System.Drawing.Point(996, 605)
+        Me.mbtn_apply.Name = "mbtn_apply"
+        Me.mbtn_apply.Size = New System.Drawing.Size(130, 40)
+        Me.mbtn_apply.TabIndex = 7
+        Me.mbtn_apply.Text = "APPLY"
+        Me.mbtn_apply.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'windexit
         '
@@ -207,7 +207,7 @@ Partial Class ui_akm
         Me.Controls.Add(Me.teamname)
         Me.Controls.Add(Me.ComboBox2)
         Me.Controls.Add(Me.windexit)
-        Me.Controls.Add(Me.mbtn_cancel)
+        Me.Controls.Add(Me.mbtn_apply)
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.PictureBox1)
@@ -234,7 +234,7 @@ Partial Class ui_akm
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
-    Friend WithEvents mbtn_cancel As System.Windows.Forms.Label
+    Friend WithEvents mbtn_apply As System.Windows.Forms.Label
     Friend WithEvents windexit As System.Windows.Forms.PictureBox
     Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
     Friend WithEvents teamname As System.Windows.Forms.RichTextBox

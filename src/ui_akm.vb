@@ -51,8 +51,8 @@ Public Class ui_akm
     End Sub
 
     Private Sub ui_akm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        mbtn_cancel.BackColor = ui_main.mainbackcolor1
-        mbtn_cancel.ForeColor = ui_main.mainfontcolor1
+        mbtn_apply.BackColor = ui_main.mainbackcolor1
+        mbtn_apply.ForeColor = ui_main.mainfontcolor1
         ComboBox2.Items.Clear()
         ' All paths are relative to the working directory.
         For Each file As String In Directory.GetDirectories("PESIDLAUNCHER\akm\")
@@ -154,7 +154,7 @@ Public Class ui_akm
         Timer1.Stop()
     End Sub
 
-    Private Sub mbtn_cancel_Click(sender As Object, e As EventArgs) Handles mbtn_cancel.Click
+    Private Sub mbtn_cancel_Click(sender As Object, e As EventArgs) Handles mbtn_apply.Click
         ' Overwrite is True, so same-named files in pb are replaced. Files only in pb remain.
         My.Computer.FileSystem.CopyDirectory("PES-ID\GDB\uni\" & mainpath.Text & "\kit_akm\" & ComboBox1.Text, "PES-ID\GDB\uni\" & mainpath.Text & "\pb", True)
         Label5.Text = "Kit (" + ComboBox1.Text + ") applied."
@@ -168,13 +168,13 @@ Public Class ui_akm
         Me.Close()
     End Sub
 
-    Private Sub mbtn_cancel_MouseEnter(sender As Object, e As EventArgs) Handles mbtn_cancel.MouseEnter
-        mbtn_cancel.BackColor = ui_main.mainbackcolor1
-        mbtn_cancel.ForeColor = ui_main.mainfontcolor2
+    Private Sub mbtn_cancel_MouseEnter(sender As Object, e As EventArgs) Handles mbtn_apply.MouseEnter
+        mbtn_apply.BackColor = ui_main.mainbackcolor1
+        mbtn_apply.ForeColor = ui_main.mainfontcolor2
     End Sub
 
-    Private Sub mbtn_cancel_MouseLeave(sender As Object, e As EventArgs) Handles mbtn_cancel.MouseLeave
-        mbtn_cancel.BackColor = ui_main.mainbackcolor1
-        mbtn_cancel.ForeColor = ui_main.mainfontcolor1
+    Private Sub mbtn_cancel_MouseLeave(sender As Object, e As EventArgs) Handles mbtn_apply.MouseLeave
+        mbtn_apply.BackColor = ui_main.mainbackcolor1
+        mbtn_apply.ForeColor = ui_main.mainfontcolor1
     End Sub
 End Class

@@ -25,7 +25,7 @@ Partial Class ui_freetheme
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ui_freetheme))
         Me.Label1 = New System.Windows.Forms.Label()
         Me.ListBox1 = New System.Windows.Forms.ListBox()
-        Me.tab_home = New System.Windows.Forms.Label()
+        Me.mbtn_download = New System.Windows.Forms.Label()
         Me.windexit = New System.Windows.Forms.PictureBox()
         Me.themename = New System.Windows.Forms.RichTextBox()
         Me.themelink = New System.Windows.Forms.RichTextBox()
@@ -56,17 +56,17 @@ Partial Class ui_freetheme
         Me.ListBox1.Size = New System.Drawing.Size(281, 299)
         Me.ListBox1.TabIndex = 1
         '
-        'tab_home
+        'mbtn_download
         '
-        Me.tab_home.BackColor = System.Drawing.Color.FromArgb(CType(CType(2, Byte), Integer), CType(CType(183, Byte), Integer), CType(CType(213, Byte), Integer))
-        Me.tab_home.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.tab_home.ForeColor = System.Drawing.Color.FromArgb(CType(CType(116, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.tab_home.Location = New System.Drawing.Point(41, 383)
-        Me.tab_home.Name = "tab_home"
-        Me.tab_home.Size = New System.Drawing.Size(230, 40)
-        Me.tab_home.TabIndex = 2
-        Me.tab_home.Text = "DOWNLOAD"
-        Me.tab_home.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.mbtn_download.BackColor = System.Drawing.Color.FromArgb(CType(CType(2, Byte), Integer), CType(CType(183, Byte), Integer), CType(CType(213, Byte), Integer))
+        Me.mbtn_download.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mbtn_download.ForeColor = System.Drawing.Color.FromArgb(CType(CType(116, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.mbtn_download.Location = New System.Drawing.Point(41, 383)
+        Me.mbtn_download.Name = "mbtn_download"
+        Me.mbtn_download.Size = New System.Drawing.Size(230, 40)
+        Me.mbtn_download.TabIndex = 2
+        Me.mbtn_download.Text = "DOWNLOAD"
+        Me.mbtn_download.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'windexit
         '
@@ -116,7 +116,7 @@ Partial Class ui_freetheme
         Me.Controls.Add(Me.themelink)
         Me.Controls.Add(Me.themename)
         Me.Controls.Add(Me.windexit)
-        Me.Controls.Add(Me.tab_home)
+        Me.Controls.Add(Me.mbtn_download)
         Me.Controls.Add(Me.ListBox1)
         Me.Controls.Add(Me.Label1)
         Me.ForeColor = System.Drawing.Color.White
@@ -132,7 +132,7 @@ Partial Class ui_freetheme
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
-    Friend WithEvents tab_home As System.Windows.Forms.Label
+    Friend WithEvents mbtn_download As System.Windows.Forms.Label
     Friend WithEvents windexit As System.Windows.Forms.PictureBox
     Friend WithEvents themename As System.Windows.Forms.RichTextBox
     Friend WithEvents themelink As System.Windows.Forms.RichTextBox

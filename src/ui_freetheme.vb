@@ -59,7 +59,7 @@ Public Class ui_freetheme
         drag = False
     End Sub
 
-    Private Sub tab_home_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tab_home.Click
+    Private Sub tab_home_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mbtn_download.Click
         Dim wc As New WebClient
         ' Relative paths resolve against the current working directory. The URL is the one chosen
         ' in ListBox1_SelectedIndexChanged.
@@ -137,8 +137,8 @@ Public Class ui_freetheme
     End Sub
 
     Private Sub ui_freetheme_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        tab_home.BackColor = ui_main.mainbackcolor1
-        tab_home.ForeColor = ui_main.mainfontcolor1
+        mbtn_download.BackColor = ui_main.mainbackcolor1
+        mbtn_download.ForeColor = ui_main.mainfontcolor1
 
         Dim wc As New WebClient
         wc.DownloadFile("https://downloads.example/ui-theme.txt?dl=1", "PESIDLAUNCHER\freetheme.dat")
@@ -177,13 +177,13 @@ Public Class ui_freetheme
         windexit.BackColor = Color.Transparent
     End Sub
 
-    Private Sub tab_home_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tab_home.MouseEnter
-        tab_home.BackColor = ui_main.mainbackcolor2
-        tab_home.ForeColor = ui_main.mainfontcolor2
+    Private Sub tab_home_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mbtn_download.MouseEnter
+        mbtn_download.BackColor = ui_main.mainbackcolor2
+        mbtn_download.ForeColor = ui_main.mainfontcolor2
     End Sub
 
-    Private Sub tab_home_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tab_home.MouseLeave
-        tab_home.BackColor = ui_main.mainbackcolor1
-        tab_home.ForeColor = ui_main.mainfontcolor1
+    Private Sub tab_home_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mbtn_download.MouseLeave
+        mbtn_download.BackColor = ui_main.mainbackcolor1
+        mbtn_download.ForeColor = ui_main.mainfontcolor1
     End Sub
 End Class

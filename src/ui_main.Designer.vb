@@ -36,7 +36,7 @@ Partial Class ui_main
         Me.labeldateinfo = New System.Windows.Forms.Label()
         Me.mbtn_dtwa = New System.Windows.Forms.Label()
         Me.mbtn_awaykit = New System.Windows.Forms.Label()
-        Me.mbtn_chckstatus = New System.Windows.Forms.Label()
+        Me.mbtn_requesttheme = New System.Windows.Forms.Label()
         Me.mbtn_updatenow = New System.Windows.Forms.Label()
         Me.patchversion = New System.Windows.Forms.TextBox()
         Me.linktoupdate = New System.Windows.Forms.TextBox()
@@ -397,7 +397,7 @@ Partial Class ui_main
         Me.gamemenu_updates.Controls.Add(Me.labeldateinfo)
         Me.gamemenu_updates.Controls.Add(Me.mbtn_dtwa)
         Me.gamemenu_updates.Controls.Add(Me.mbtn_awaykit)
-        Me.gamemenu_updates.Controls.Add(Me.mbtn_chckstatus)
+        Me.gamemenu_updates.Controls.Add(Me.mbtn_requesttheme)
         Me.gamemenu_updates.Controls.Add(Me.mbtn_updatenow)
         Me.gamemenu_updates.Controls.Add(Me.patchversion)
         Me.gamemenu_updates.Controls.Add(Me.linktoupdate)
@@ -459,17 +459,17 @@ Partial Class ui_main
         Me.mbtn_awaykit.Text = "AWAY KIT MANAGER"
         Me.mbtn_awaykit.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'mbtn_chckstatus
+        'mbtn_requesttheme
         '
-        Me.mbtn_chckstatus.BackColor = System.Drawing.Color.FromArgb(CType(CType(2, Byte), Integer), CType(CType(183, Byte), Integer), CType(CType(213, Byte), Integer))
-        Me.mbtn_chckstatus.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.mbtn_chckstatus.ForeColor = System.Drawing.Color.FromArgb(CType(CType(116, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.mbtn_chckstatus.Location = New System.Drawing.Point(673, 22)
-        Me.mbtn_chckstatus.Name = "mbtn_chckstatus"
-        Me.mbtn_chckstatus.Size = New System.Drawing.Size(244, 40)
-        Me.mbtn_chckstatus.TabIndex = 10
-        Me.mbtn_chckstatus.Text = "REQUEST THEME"
-        Me.mbtn_chckstatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.mbtn_requesttheme.BackColor = System.Drawing.Color.FromArgb(CType(CType(2, Byte), Integer), CType(CType(183, Byte), Integer), CType(CType(213, Byte), Integer))
+        Me.mbtn_requesttheme.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mbtn_requesttheme.ForeColor = System.Drawing.Color.FromArgb(CType(CType(116, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.mbtn_requesttheme.Location = New System.Drawing.Point(673, 22)
+        Me.mbtn_requesttheme.Name = "mbtn_requesttheme"
+        Me.mbtn_requesttheme.Size = New System.Drawing.Size(244, 40)
+        Me.mbtn_requesttheme.TabIndex = 10
+        Me.mbtn_requesttheme.Text = "REQUEST THEME"
+        Me.mbtn_requesttheme.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'mbtn_updatenow
         '

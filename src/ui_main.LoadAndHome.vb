@@ -96,8 +96,8 @@ Partial Public Class ui_main
                 mbtn_themeapply.ForeColor = mainfontcolor1
                 mbtn_awaykit.BackColor = mainbackcolor1
                 mbtn_awaykit.ForeColor = mainfontcolor1
-                mbtn_chckstatus.BackColor = mainbackcolor1
-                mbtn_chckstatus.ForeColor = mainfontcolor1
+                mbtn_requesttheme.BackColor = mainbackcolor1
+                mbtn_requesttheme.ForeColor = mainfontcolor1
                 mbtn_dtwa.BackColor = mainbackcolor1
                 mbtn_dtwa.ForeColor = mainfontcolor1
                 mbtn_login.BackColor = mainbackcolor1

@@ -60,8 +60,8 @@ Partial Public Class ui_main
             mbtn_checkforupdates.ForeColor = mainfontcolor1
             mbtn_awaykit.BackColor = mainbackcolor1
             mbtn_awaykit.ForeColor = mainfontcolor1
-            mbtn_chckstatus.BackColor = mainbackcolor1
-            mbtn_chckstatus.ForeColor = mainfontcolor1
+            mbtn_requesttheme.BackColor = mainbackcolor1
+            mbtn_requesttheme.ForeColor = mainfontcolor1
             mbtn_dtwa.BackColor = mainbackcolor1
             mbtn_dtwa.ForeColor = mainfontcolor1
             mbtn_login.BackColor = mainbackcolor1
@@ -145,8 +145,8 @@ Partial Public Class ui_main
             mbtn_checkforupdates.ForeColor = mainfontcolor1
             mbtn_awaykit.BackColor = mainbackcolor1
             mbtn_awaykit.ForeColor = mainfontcolor1
-            mbtn_chckstatus.BackColor = mainbackcolor1
-            mbtn_chckstatus.ForeColor = mainfontcolor1
+            mbtn_requesttheme.BackColor = mainbackcolor1
+            mbtn_requesttheme.ForeColor = mainfontcolor1
             mbtn_dtwa.BackColor = mainbackcolor1
             mbtn_dtwa.ForeColor = mainfontcolor1
             mbtn_login.BackColor = mainbackcolor1
@@ -440,14 +440,14 @@ Partial Public Class ui_main
         mbtn_login.ForeColor = mainfontcolor1
     End Sub
 
-    Private Sub mbtn_chckstatus_MouseEnter(sender As Object, e As EventArgs) Handles mbtn_chckstatus.MouseEnter
-        mbtn_chckstatus.BackColor = mainbackcolor2
-        mbtn_chckstatus.ForeColor = mainfontcolor2
+    Private Sub mbtn_chckstatus_MouseEnter(sender As Object, e As EventArgs) Handles mbtn_requesttheme.MouseEnter
+        mbtn_requesttheme.BackColor = mainbackcolor2
+        mbtn_requesttheme.ForeColor = mainfontcolor2
     End Sub
 
-    Private Sub mbtn_chckstatus_MouseLeave(sender As Object, e As EventArgs) Handles mbtn_chckstatus.MouseLeave
-        mbtn_chckstatus.BackColor = mainbackcolor1
-        mbtn_chckstatus.ForeColor = mainfontcolor1
+    Private Sub mbtn_chckstatus_MouseLeave(sender As Object, e As EventArgs) Handles mbtn_requesttheme.MouseLeave
+        mbtn_requesttheme.BackColor = mainbackcolor1
+        mbtn_requesttheme.ForeColor = mainfontcolor1
     End Sub
 
     Private Sub mbtn_awaykit_MouseEnter(sender As Object, e As EventArgs) Handles mbtn_awaykit.MouseEnter
@@ -470,7 +470,7 @@ Partial Public Class ui_main
         mbtn_dtwa.ForeColor = mainfontcolor1
     End Sub
 
-    Private Sub mbtn_chckstatus_Click(sender As Object, e As EventArgs) Handles mbtn_chckstatus.Click
+    Private Sub mbtn_chckstatus_Click(sender As Object, e As EventArgs) Handles mbtn_requesttheme.Click
         ui_requesttheme.Show()
     End Sub
 End Class

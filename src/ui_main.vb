@@ -36,7 +36,7 @@ Partial Public Class ui_main
 
     Friend WithEvents graphicsmain_pesid As System.Windows.Forms.Label
     Friend WithEvents mbtn_awaykit As System.Windows.Forms.Label
-    Friend WithEvents mbtn_chckstatus As System.Windows.Forms.Label
+    Friend WithEvents mbtn_requesttheme As System.Windows.Forms.Label
     Friend WithEvents mbtn_dtwa As System.Windows.Forms.Label
     Friend WithEvents labeldateinfo As System.Windows.Forms.Label
     Friend WithEvents rtb As System.Windows.Forms.RichTextBox

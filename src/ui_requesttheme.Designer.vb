@@ -27,7 +27,7 @@ Partial Class ui_requesttheme
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox
         Me.windexit = New System.Windows.Forms.PictureBox
         Me.Label2 = New System.Windows.Forms.Label
-        Me.tab_home = New System.Windows.Forms.Label
+        Me.mbtn_request = New System.Windows.Forms.Label
         CType(Me.windexit, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -74,17 +74,17 @@ Partial Class ui_requesttheme
         Me.Label2.TabIndex = 14
         Me.Label2.Text = "*If possible, include image references by link."
         '
-        'tab_home
+        'mbtn_request
         '
-        Me.tab_home.BackColor = System.Drawing.Color.FromArgb(CType(CType(2, Byte), Integer), CType(CType(183, Byte), Integer), CType(CType(213, Byte), Integer))
-        Me.tab_home.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.tab_home.ForeColor = System.Drawing.Color.FromArgb(CType(CType(116, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.tab_home.Location = New System.Drawing.Point(503, 432)
-        Me.tab_home.Name = "tab_home"
-        Me.tab_home.Size = New System.Drawing.Size(230, 40)
-        Me.tab_home.TabIndex = 15
-        Me.tab_home.Text = "REQUEST NOW"
-        Me.tab_home.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.mbtn_request.BackColor = System.Drawing.Color.FromArgb(CType(CType(2, Byte), Integer), CType(CType(183, Byte), Integer), CType(CType(213, Byte), Integer))
+        Me.mbtn_request.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mbtn_request.ForeColor = System.Drawing.Color.FromArgb(CType(CType(116, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.mbtn_request.Location = New System.Drawing.Point(503, 432)
+        Me.mbtn_request.Name = "mbtn_request"
+        Me.mbtn_request.Size = New System.Drawing.Size(230, 40)
+        Me.mbtn_request.TabIndex = 15
+        Me.mbtn_request.Text = "REQUEST NOW"
+        Me.mbtn_request.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'ui_requesttheme
         '
@@ -92,7 +92,7 @@ Partial Class ui_requesttheme
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(32, Byte), Integer), CType(CType(32, Byte), Integer), CType(CType(32, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(745, 502)
-        Me.Controls.Add(Me.tab_home)
+        Me.Controls.Add(Me.mbtn_request)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.windexit)
         Me.Controls.Add(Me.RichTextBox1)
@@ -112,5 +112,5 @@ Partial Class ui_requesttheme
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents windexit As System.Windows.Forms.PictureBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents tab_home As System.Windows.Forms.Label
+    Friend WithEvents mbtn_request As System.Windows.Forms.Label
 End Class

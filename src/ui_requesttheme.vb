@@ -56,22 +56,22 @@ Public Class ui_requesttheme
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
 
     End Sub
-    Private Sub tab_home_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tab_home.MouseEnter
-        tab_home.BackColor = ui_main.mainbackcolor2
-        tab_home.ForeColor = ui_main.mainfontcolor2
+    Private Sub tab_home_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles mbtn_request.MouseEnter
+        mbtn_request.BackColor = ui_main.mainbackcolor2
+        mbtn_request.ForeColor = ui_main.mainfontcolor2
     End Sub
 
-    Private Sub tab_home_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tab_home.MouseLeave
-        tab_home.BackColor = ui_main.mainbackcolor1
-        tab_home.ForeColor = ui_main.mainfontcolor1
+    Private Sub tab_home_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mbtn_request.MouseLeave
+        mbtn_request.BackColor = ui_main.mainbackcolor1
+        mbtn_request.ForeColor = ui_main.mainfontcolor1
     End Sub
     Private Sub ui_requesttheme_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Replaces the designer colors so the button starts in the main window's current theme.
-        tab_home.BackColor = ui_main.mainbackcolor1
-        tab_home.ForeColor = ui_main.mainfontcolor1
+        mbtn_request.BackColor = ui_main.mainbackcolor1
+        mbtn_request.ForeColor = ui_main.mainfontcolor1
     End Sub
 
-    Private Sub tab_home_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tab_home.Click
+    Private Sub tab_home_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mbtn_request.Click
         Dim newmessage As New MailMessage
         Try
             newmessage.From = New MailAddress("themes@requests.example")

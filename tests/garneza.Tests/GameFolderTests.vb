@@ -293,7 +293,7 @@ Public Class GameFolderTests
                 akm.ComboBox1.SelectedItem = "retro"
                 Dim preview As Bitmap = CType(akm.PictureBox1.Image, Bitmap)
                 Assert.Equal(Color.Yellow.ToArgb(), preview.GetPixel(0, 0).ToArgb())
-                Click(akm.mbtn_cancel)
+                Click(akm.mbtn_apply)
                 Assert.Equal("Kit (retro) applied.", akm.Label5.Text)
                 Assert.Equal(File.ReadAllBytes("PES-ID/GDB/uni/102/kit_akm/retro/kit.png"), File.ReadAllBytes("PES-ID/GDB/uni/102/pb/kit.png"))
             End Sub)

@@ -110,7 +110,7 @@ Public Class SubscriberTests
                 Click(main.mbtn_dtwa)
                 Dim free As ui_freetheme = OpenForm(Of ui_freetheme)()
                 free.ListBox1.SelectedIndex = 1
-                Assert.Equal({"Forest Successfully downloaded, you can change your theme to Forest in the main launcher."}, Messages(Sub() Click(free.tab_home)))
+                Assert.Equal({"Forest Successfully downloaded, you can change your theme to Forest in the main launcher."}, Messages(Sub() Click(free.mbtn_download)))
                 Assert.True(File.Exists("PESIDLAUNCHER/themes/Forest/config.ini"))
                 Assert.False(File.Exists("PESIDLAUNCHER/themes.dat"))
                 Dim themes As List(Of String) = main.themescb_selected.Items.Cast(Of String)().ToList()
@@ -130,11 +130,11 @@ Public Class SubscriberTests
             Sub()
                 Dim main As ui_main = Launch()
                 main.TextBox1.Text = "Requester"
-                Click(main.mbtn_chckstatus)
+                Click(main.mbtn_requesttheme)
                 Dim request As ui_requesttheme = OpenForm(Of ui_requesttheme)()
                 request.RichTextBox1.Text = "A dark blue theme, please"
                 Dim before As Integer = Directory.GetFiles(Mail).Length
-                Assert.Equal({"Theme Requested! If possible the theme will be added, please oftenly check available themes in [Download Themes Without Ads]"}, Messages(Sub() Click(request.tab_home)))
+                Assert.Equal({"Theme Requested! If possible the theme will be added, please oftenly check available themes in [Download Themes Without Ads]"}, Messages(Sub() Click(request.mbtn_request)))
                 Assert.Null(OpenForm(Of ui_requesttheme)())
                 Dim sent As String = Directory.GetFiles(Mail).Select(Function(f) File.ReadAllText(f)).Last(Function(m) m.Contains("Requester"))
                 Assert.Equal(before + 1, Directory.GetFiles(Mail).Length)
@@ -146,10 +146,10 @@ Public Class SubscriberTests
                 Directory.Move(Mail, Mail & ".kept")
                 Try
                     File.WriteAllText(Mail, "")
-                    Click(main.mbtn_chckstatus)
+                    Click(main.mbtn_requesttheme)
                     request = OpenForm(Of ui_requesttheme)()
                     request.RichTextBox1.Text = "Another theme"
-                    Assert.Equal({"Failed to request theme, please check your internet connection."}, Messages(Sub() Click(request.tab_home)))
+                    Assert.Equal({"Failed to request theme, please check your internet connection."}, Messages(Sub() Click(request.mbtn_request)))
                     Assert.NotNull(OpenForm(Of ui_requesttheme)())
                     Assert.Equal("Another theme", request.RichTextBox1.Text)
                 Finally
