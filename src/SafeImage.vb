@@ -8,8 +8,7 @@ Module SafeImage
         ' Reads through a read-only FileStream instead of Image.FromFile, which keeps the file
         ' locked while the image is alive.
         Using fs As New FileStream(path, FileMode.Open, FileAccess.Read)
-            Dim img As Image = Image.FromStream(fs)
-            Return img
+            Return Image.FromStream(fs)
         End Using
     End Function
 End Module

@@ -66,7 +66,7 @@ Public Class ui_akm
         Dim box = New RichTextBox()
         box.Text = reader.ReadToEnd()
         reader.Close()
-        Dim b As String = 0
+        Dim b As Integer = 0
         While b <> box.Lines.Count
             If b = 0 Then
                 ' Each teamlist.txt line is name-hyphen-path split at the first hyphen, e.g.
@@ -94,7 +94,7 @@ Public Class ui_akm
         Dim box = New RichTextBox()
         box.Text = reader.ReadToEnd()
         reader.Close()
-        Dim b As String = 0
+        Dim b As Integer = 0
         While b <> box.Lines.Count
             If b = 0 Then
                 teampath.Text = box.Lines(b).Substring((box.Lines(b).IndexOf("-"c) + 1))

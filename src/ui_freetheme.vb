@@ -149,7 +149,7 @@ Public Class ui_freetheme
         txt.Text = sr.ReadToEnd
         sr.Close()
 
-        Dim i As String = 0
+        Dim i As Integer = 0
         Do Until i = txt.Lines.Count
             ' A line without a hyphen, such as the empty one after a final newline, names no theme.
             If txt.Lines(i).IndexOf("-"c) < 0 Then

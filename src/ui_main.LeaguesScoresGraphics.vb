@@ -78,12 +78,12 @@ Partial Public Class ui_main
 
         ' Without -d the tool compresses, appending .zlib to the input name. The result is
         ' unnamed_1982.bin.unzlib.zlib.
-        Dim zlibhack As ProcessStartInfo = New ProcessStartInfo()
-        zlibhack.FileName = "PESIDLAUNCHER\zlibtool.exe"
-        zlibhack.Arguments = "PES-ID\pesid-ml\img\dt0f.img\unnamed_1982.bin.unzlib"
-        zlibhack.UseShellExecute = True
-        zlibhack.WindowStyle = ProcessWindowStyle.Minimized
-        proce = Process.Start(zlibhack)
+        Dim z_structures As ProcessStartInfo = New ProcessStartInfo()
+        z_structures.FileName = "PESIDLAUNCHER\zlibtool.exe"
+        z_structures.Arguments = "PES-ID\pesid-ml\img\dt0f.img\unnamed_1982.bin.unzlib"
+        z_structures.UseShellExecute = True
+        z_structures.WindowStyle = ProcessWindowStyle.Minimized
+        proce = Process.Start(z_structures)
         proce.WaitForExit()
         ' The original must be gone before the rename, because RenameFile throws when the target
         ' name already exists.
@@ -224,7 +224,7 @@ Partial Public Class ui_main
     ''' </summary>
     Private Sub scoreslb_sblist_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles scoreslb_sblist.SelectedIndexChanged
         scoreslbl_selectedsb.Text = CStr(scoreslb_sblist.SelectedItem)
-        scorespb_selectedsb.Image = SafeImageFromFile(CStr("PES-ID\pesid-scoreboards\" & scoreslb_sblist.SelectedItem & "\preview.jpg"))
+        scorespb_selectedsb.Image = SafeImageFromFile("PES-ID\pesid-scoreboards\" & scoreslb_sblist.SelectedItem & "\preview.jpg")
         If System.IO.Directory.Exists("PES-ID\pesid-scoreboards\" & scoreslb_sblist.Text & "\4-3") Then
             status43.Enabled = True
         Else

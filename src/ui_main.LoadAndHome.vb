@@ -51,8 +51,7 @@ Partial Public Class ui_main
                 secondfontcolor1 = Color.FromArgb(CInt(configstr.Lines(25)), CInt(configstr.Lines(26)), CInt(configstr.Lines(27)))
                 secondfontcolor2 = Color.FromArgb(CInt(configstr.Lines(29)), CInt(configstr.Lines(30)), CInt(configstr.Lines(31)))
                 ' This colour becomes the foreground of all seven menu panels.
-                Dim menuname As Color = New Color
-                menuname = Color.FromArgb(CInt(configstr.Lines(33)), CInt(configstr.Lines(34)), CInt(configstr.Lines(35)))
+                Dim menuname As Color = Color.FromArgb(CInt(configstr.Lines(33)), CInt(configstr.Lines(34)), CInt(configstr.Lines(35)))
                 gamemenu_home.BackgroundImage = SafeImageFromFile("PESIDLAUNCHER\themes\" & themetxtbox.Text & "\gmenu_home.png")
                 gamemenu_home.ForeColor = menuname
                 gamemenu_leagues.BackgroundImage = SafeImageFromFile("PESIDLAUNCHER\themes\" & themetxtbox.Text & "\gmenu_leagues.png")
@@ -317,15 +316,13 @@ Partial Public Class ui_main
     ''' </summary>
     Private Sub sbtn_settings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sbtn_settings.Click
         Try
-            Dim sub_openconfig As New Process
-            sub_openconfig = Process.Start("settings.exe")
+            Process.Start("settings.exe")
         Catch ex As Exception
         End Try
     End Sub
     Private Sub sbtn_config_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sbtn_config.Click
         Try
-            Dim sub_openconfig As New Process
-            sub_openconfig = Process.Start("ZENMEFEN\config.exe")
+            Process.Start("ZENMEFEN\config.exe")
         Catch ex As Exception
         End Try
     End Sub
@@ -339,12 +336,10 @@ Partial Public Class ui_main
         Try
             If gamever_selected.SelectedIndex = 0 Then
                 File.Copy("PESIDLAUNCHER\pid_100.dll", "pid.dll", True)
-                Dim sub_openPES As New Process
-                sub_openPES = Process.Start("zenmefen2013_100.exe")
+                Process.Start("zenmefen2013_100.exe")
             ElseIf gamever_selected.SelectedIndex = 1 Then
                 File.Copy("PESIDLAUNCHER\pid_104.dll", "pid.dll", True)
-                Dim sub_openPES As New Process
-                sub_openPES = Process.Start("zenmefen2013.exe")
+                Process.Start("zenmefen2013.exe")
             End If
         Catch ex As Exception
             MsgBox("Failed to start the game: " & ex.Message, MsgBoxStyle.Exclamation, "PES-ID UI")

@@ -18,8 +18,7 @@ Partial Public Class ui_main
             gamemenu_switches.BackgroundImage = My.Resources.gmenu_switches
             gamemenu_themes.BackgroundImage = My.Resources.gmenu_themes
             gamemenu_updates.BackgroundImage = My.Resources.gmenu_updates
-            Dim DefaultFontColor As Color = Nothing
-            DefaultFontColor = Color.FromArgb(255, 255, 255)
+            Dim DefaultFontColor As Color = Color.FromArgb(255, 255, 255)
             gamemenu_home.ForeColor = DefaultFontColor
             gamemenu_leagues.ForeColor = DefaultFontColor
             gamemenu_switches.ForeColor = DefaultFontColor
@@ -297,8 +296,7 @@ Partial Public Class ui_main
 
     Private Sub openingweb_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles openingweb.Tick
         Dim rd As New IO.StreamReader("PESIDLAUNCHER\ui-link.txt")
-        Dim site As String
-        site = rd.ReadToEnd
+        Dim site As String = rd.ReadToEnd
         rd.Close()
         Diagnostics.Process.Start(site)
         openingweb.Stop()
@@ -345,8 +343,7 @@ Partial Public Class ui_main
         wc.Dispose()
         Dim fz As New ICSharpCode.SharpZipLib.Zip.FastZip
         fz.ExtractZip("update.bin", Application.StartupPath, "")
-        Dim updt As New Process
-        updt = Process.Start("update.exe")
+        Process.Start("update.exe")
         End
     End Sub
 
